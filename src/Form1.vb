@@ -11,7 +11,7 @@ Public Class Form1
     End Sub
 
     Private Sub FlatButton1_Click(sender As Object, e As EventArgs) Handles FlatButton1.Click
-        If My.Settings.Login = FlatTextBox1.Text And My.Settings.Hasło = FlatTextBox2.Text Then
+        If My.Settings.Login <> "" And My.Settings.Login = FlatTextBox1.Text And My.Settings.Hasło = FlatTextBox2.Text Then
             Me.Hide()
             main.Show()
             Me.Close()

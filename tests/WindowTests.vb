@@ -44,11 +44,15 @@ Public Class WindowTests
     End Function
 
     <Fact>
-    Public Sub StoredLoginOpensMainWithGreetingAndWrongPasswordIsRefused()
-        Lekcja_2_styl_i_panel.My.Settings.Login = "ania"
-        Lekcja_2_styl_i_panel.My.Settings.Hasło = "tajne1"
+    Public Sub StoredLoginOpensMainWithGreetingAndWrongPasswordOrNoAccountIsRefused()
+        Lekcja_2_styl_i_panel.My.Settings.Login = ""
+        Lekcja_2_styl_i_panel.My.Settings.Hasło = ""
         Dim Login As New Form1
         Login.Show()
+        Assert.Equal({"Złe hasło lub login!"}, SignIn(Login, "", ""))
+
+        Lekcja_2_styl_i_panel.My.Settings.Login = "ania"
+        Lekcja_2_styl_i_panel.My.Settings.Hasło = "tajne1"
 
         Assert.Equal({"Złe hasło lub login!"}, SignIn(Login, "ania", "zle"))
         Assert.True(Login.Visible)
